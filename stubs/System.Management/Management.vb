@@ -92,7 +92,7 @@ Public Class PropertyData
     Private ReadOnly _Name As String
     Private ReadOnly _Value As Object
 
-    Friend Sub New(ByVal name As String, ByVal value As Object)
+    Public Sub New(ByVal name As String, ByVal value As Object)
         Me._Name = name
         Me._Value = value
     End Sub
