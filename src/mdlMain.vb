@@ -67,11 +67,11 @@ Public Module mdlMain
     End Function
 
     ''' <summary>
-    ''' Moves the splash's progress bar one step and repaints the splash, as no message loop runs yet.
+    ''' Moves the splash's progress bar one step and lets the splash paint, as no message loop runs yet.
     ''' </summary>
     Private Sub AdvanceLoading(ByVal loading As Loading)
         loading.pbLoading.PerformStep()
-        loading.Refresh()
+        Application.DoEvents()
     End Sub
 
 End Module
