@@ -15,7 +15,7 @@ Public Module Utility
     Public Sub FillProperties(ByRef row As Object, ByVal managementObject As ManagementObject)
         For Each data As PropertyData In managementObject.Properties
             Dim rowProperty As Reflection.PropertyInfo = row.GetType().GetProperty(data.Name)
-            If rowProperty IsNot Nothing AndAlso rowProperty.CanWrite AndAlso data.Value IsNot Nothing Then
+            If rowProperty IsNot Nothing AndAlso data.Value IsNot Nothing Then
                 ' Real WMI gives typed values and the stand-in gives text; both convert alike.
                 rowProperty.SetValue(row, Convert.ChangeType(data.Value, rowProperty.PropertyType, Globalization.CultureInfo.InvariantCulture), Nothing)
             End If
