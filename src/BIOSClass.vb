@@ -101,19 +101,25 @@ Public Class BIOSClass
         Try
             managementObjectSearcher = New ManagementObjectSearcher(BIOSClass._ManagementQuery)
 
-            For Each managementObject As ManagementObject In managementObjectSearcher.Get()
-                ' A new instance for each result, so records never share state.
-                biosItem = New BIOSClass
-                Dim row As Object = biosItem
-                Utility.FillProperties(row, managementObject)
-                ' Row must still hold a BIOSClass here. Any other type raises
-                ' InvalidCastException, which ends the loop through the catch below.
-                biosItem = CType(row, BIOSClass)
-                biosItems.Add(biosItem)
-            Next
+            Using managementObjects As ManagementObjectCollection = managementObjectSearcher.Get()
+                For Each managementObject As ManagementObject In managementObjects
+                    Using managementObject
+                        ' A new instance for each result, so records never share state.
+                        biosItem = New BIOSClass
+                        Dim row As Object = biosItem
+                        Utility.FillProperties(row, managementObject)
+                        ' Row must still hold a BIOSClass here. Any other type raises
+                        ' InvalidCastException, which ends the loop through the catch below.
+                        biosItem = CType(row, BIOSClass)
+                        biosItems.Add(biosItem)
+                    End Using
+                Next
+            End Using
 
         Catch ex As Exception
 
+        Finally
+            If managementObjectSearcher IsNot Nothing Then managementObjectSearcher.Dispose()
         End Try
 
         Return biosItems

@@ -14,26 +14,31 @@ namespace SystemInfo
     /// </summary>
     public static void CMDAutomate(string command, TextBox txtResults)
     {
-        var proc = new Process();
-        var info = new ProcessStartInfo();
-        info.FileName = "cmd";
-        info.RedirectStandardInput = true;
-        info.RedirectStandardOutput = true;
-        info.CreateNoWindow = true;
-        info.WindowStyle = ProcessWindowStyle.Hidden;
-        // Redirecting the streams needs UseShellExecute set to false.
-        info.UseShellExecute = false;
-        proc.StartInfo = info;
-        proc.Start();
-        StreamReader output = proc.StandardOutput;
-        StreamWriter input = proc.StandardInput;
-        input.WriteLine(command);
-        // Sending exit ends cmd, so ReadToEnd below can finish; without it the read would wait for
-        // more input.
-        input.WriteLine("exit");
-        txtResults.Text = output.ReadToEnd();
-        input.Close();
-        output.Close();
+        using (var proc = new Process())
+        {
+            var info = new ProcessStartInfo();
+            info.FileName = "cmd";
+            info.RedirectStandardInput = true;
+            info.RedirectStandardOutput = true;
+            info.CreateNoWindow = true;
+            info.WindowStyle = ProcessWindowStyle.Hidden;
+            // Redirecting the streams needs UseShellExecute set to false.
+            info.UseShellExecute = false;
+            proc.StartInfo = info;
+            proc.Start();
+            using (StreamReader output = proc.StandardOutput)
+            using (StreamWriter input = proc.StandardInput)
+            {
+                input.WriteLine(command);
+                // Sending exit ends cmd, so ReadToEnd below can finish; without it the read would wait for
+                // more input.
+                input.WriteLine("exit");
+                txtResults.Text = output.ReadToEnd();
+                proc.WaitForExit();
+                input.Close();
+                output.Close();
+            }
+        }
     }
     
     public static string CMDAutomate(string command)
@@ -49,23 +54,28 @@ namespace SystemInfo
              info.UseShellExecute = false;
              info.CreateNoWindow = true;
 
-             var proc = Process.Start(info);
-             string s = proc.StandardOutput.ReadToEnd();
-             string s2 = proc.StandardError.ReadToEnd();
-             proc.WaitForExit();
-             // Standard output wins; error text is returned only when standard output is empty,
-             // and "..." when both are empty.
-             if (s.Length != 0)
+             using (var proc = Process.Start(info))
              {
-                 return s;
-             }
-             else if (s2.Length != 0)
-             {
-                 return s2;
-             }
-             else
-             {
-                 return "...";
+                 // Standard error is read on another thread while standard output is read here, so
+                 // a child that fills the error pipe before it closes its output cannot block both.
+                 var error = proc.StandardError.ReadToEndAsync();
+                 string s = proc.StandardOutput.ReadToEnd();
+                 string s2 = error.Result;
+                 proc.WaitForExit();
+                 // Standard output wins; error text is returned only when standard output is empty,
+                 // and "..." when both are empty.
+                 if (s.Length != 0)
+                 {
+                     return s;
+                 }
+                 else if (s2.Length != 0)
+                 {
+                     return s2;
+                 }
+                 else
+                 {
+                     return "...";
+                 }
              }
 
          }
@@ -88,21 +98,24 @@ namespace SystemInfo
              info.UseShellExecute = false;
              info.CreateNoWindow = true;
 
-             var proc = Process.Start(info);
-             string s = proc.StandardOutput.ReadToEnd();
-             string s2 = proc.StandardError.ReadToEnd();
-             proc.WaitForExit();
-             if (s.Length != 0)
+             using (var proc = Process.Start(info))
              {
-                 return s;
-             }
-             else if (s2.Length != 0)
-             {
-                 return s2;
-             }
-             else
-             {
-                 return "...";
+                 var error = proc.StandardError.ReadToEndAsync();
+                 string s = proc.StandardOutput.ReadToEnd();
+                 string s2 = error.Result;
+                 proc.WaitForExit();
+                 if (s.Length != 0)
+                 {
+                     return s;
+                 }
+                 else if (s2.Length != 0)
+                 {
+                     return s2;
+                 }
+                 else
+                 {
+                     return "...";
+                 }
              }
 
          }

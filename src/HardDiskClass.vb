@@ -108,18 +108,24 @@ Public Class HardDiskClass
         Try
             managementObjectSearcher = New ManagementObjectSearcher(HardDiskClass._ManagementQuery)
 
-            For Each managementObject As ManagementObject In managementObjectSearcher.Get()
-                hardDisk = New HardDiskClass
-                Dim row As Object = hardDisk
-                Utility.FillProperties(row, managementObject)
-                ' If row no longer holds a HardDiskClass, this cast throws and the catch below
-                ' ends the enumeration.
-                hardDisk = CType(row, HardDiskClass)
-                hardDisks.Add(hardDisk)
-            Next
+            Using managementObjects As ManagementObjectCollection = managementObjectSearcher.Get()
+                For Each managementObject As ManagementObject In managementObjects
+                    Using managementObject
+                        hardDisk = New HardDiskClass
+                        Dim row As Object = hardDisk
+                        Utility.FillProperties(row, managementObject)
+                        ' If row no longer holds a HardDiskClass, this cast throws and the catch below
+                        ' ends the enumeration.
+                        hardDisk = CType(row, HardDiskClass)
+                        hardDisks.Add(hardDisk)
+                    End Using
+                Next
+            End Using
 
         Catch ex As Exception
 
+        Finally
+            If managementObjectSearcher IsNot Nothing Then managementObjectSearcher.Dispose()
         End Try
 
         Return hardDisks

@@ -58,12 +58,11 @@ Public Class InfoFormModel
     ''' Close on ESC
     ''' </summary>
     Private Sub InfoFormModel_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        ' Every key press is marked handled; with KeyPreview on, child controls receive no typed
-        ' characters.
-        e.Handled = True
-
         ' 27 is the ESC character code.
         If Asc(e.KeyChar) = 27 Then
+            ' Only ESC is marked handled; with KeyPreview on, other keys still reach the child
+            ' controls, so their text can be copied.
+            e.Handled = True
             ' ESC is pressed, close the form
             Me.Close()
         End If

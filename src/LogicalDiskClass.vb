@@ -187,19 +187,25 @@ Public Class LogicalDiskClass
         Try
             managementObjectSearcher = New ManagementObjectSearcher(LogicalDiskClass._ManagementQuery)
 
-            For Each managementObject As ManagementObject In managementObjectSearcher.Get()
-                ' Each result gets its own instance, so no record shares fields with another.
-                logicalDisk = New LogicalDiskClass
-                Dim row As Object = logicalDisk
-                Utility.FillProperties(row, managementObject)
-                ' The cast needs row to still be a LogicalDiskClass. Any other type throws, and
-                ' the empty catch below ends the enumeration.
-                logicalDisk = CType(row, LogicalDiskClass)
-                logicalDisks.Add(logicalDisk)
-            Next
+            Using managementObjects As ManagementObjectCollection = managementObjectSearcher.Get()
+                For Each managementObject As ManagementObject In managementObjects
+                    Using managementObject
+                        ' Each result gets its own instance, so no record shares fields with another.
+                        logicalDisk = New LogicalDiskClass
+                        Dim row As Object = logicalDisk
+                        Utility.FillProperties(row, managementObject)
+                        ' The cast needs row to still be a LogicalDiskClass. Any other type throws, and
+                        ' the empty catch below ends the enumeration.
+                        logicalDisk = CType(row, LogicalDiskClass)
+                        logicalDisks.Add(logicalDisk)
+                    End Using
+                Next
+            End Using
 
         Catch ex As Exception
 
+        Finally
+            If managementObjectSearcher IsNot Nothing Then managementObjectSearcher.Dispose()
         End Try
 
         Return logicalDisks

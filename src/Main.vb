@@ -100,8 +100,9 @@ Public Class Main
                               ByVal e As System.EventArgs) Handles miAbout.Click
 
         ' The dialog is modal and owned by this window.
-        Dim about As New About
-        about.ShowDialog(Me)
+        Using about As New About
+            about.ShowDialog(Me)
+        End Using
 
     End Sub
 
@@ -109,8 +110,9 @@ Public Class Main
     Private Sub miSettings_Click(ByVal sender As System.Object,
                                  ByVal e As System.EventArgs) Handles miSettings.Click
 
-        Dim setting As New Settings
-        setting.ShowDialog(Me)
+        Using setting As New Settings
+            setting.ShowDialog(Me)
+        End Using
 
     End Sub
 
@@ -121,8 +123,9 @@ Public Class Main
 
         ' A new instance is created on each click, and ShowDialog with Me as owner keeps the main
         ' window blocked until it closes.
-        Dim cpuInfo As ProcessorInfo = New ProcessorInfo
-        cpuInfo.ShowDialog(Me)
+        Using cpuInfo As ProcessorInfo = New ProcessorInfo
+            cpuInfo.ShowDialog(Me)
+        End Using
 
     End Sub
 
@@ -131,8 +134,9 @@ Public Class Main
                               ByVal e As System.EventArgs) Handles pbHardDisk.Click,
                                                                    miHardDisk.Click
 
-        Dim hardDiskInfo As HardDiskInfo = New HardDiskInfo
-        hardDiskInfo.ShowDialog(Me)
+        Using hardDiskInfo As HardDiskInfo = New HardDiskInfo
+            hardDiskInfo.ShowDialog(Me)
+        End Using
 
     End Sub
 
@@ -141,8 +145,9 @@ Public Class Main
                                  ByVal e As System.EventArgs) Handles pbLogicalDisk.Click,
                                                                       miLogicalDisk.Click
 
-        Dim logicalDiskInfo As LogicalDiskInfo = New LogicalDiskInfo
-        logicalDiskInfo.ShowDialog(Me)
+        Using logicalDiskInfo As LogicalDiskInfo = New LogicalDiskInfo
+            logicalDiskInfo.ShowDialog(Me)
+        End Using
 
     End Sub
 
@@ -151,8 +156,9 @@ Public Class Main
                                  ByVal e As System.EventArgs) Handles pbMotherboard.Click,
                                                                       miMotherboard.Click
 
-        Dim motherboardInfo As MotherboardInfo = New MotherboardInfo
-        motherboardInfo.ShowDialog(Me)
+        Using motherboardInfo As MotherboardInfo = New MotherboardInfo
+            motherboardInfo.ShowDialog(Me)
+        End Using
 
     End Sub
 
@@ -161,8 +167,9 @@ Public Class Main
                           ByVal e As System.EventArgs) Handles pbBIOS.Click,
                                                                miBIOS.Click
 
-        Dim biosInfo As BIOSInfo = New BIOSInfo
-        biosInfo.ShowDialog(Me)
+        Using biosInfo As BIOSInfo = New BIOSInfo
+            biosInfo.ShowDialog(Me)
+        End Using
 
     End Sub
 
@@ -171,8 +178,9 @@ Public Class Main
                             ByVal e As System.EventArgs) Handles pbMemory.Click,
                                                                  miMemory.Click
 
-        Dim memoryInfo As MemoryInfo = New MemoryInfo
-        memoryInfo.ShowDialog(Me)
+        Using memoryInfo As MemoryInfo = New MemoryInfo
+            memoryInfo.ShowDialog(Me)
+        End Using
 
     End Sub
 
@@ -181,8 +189,9 @@ Public Class Main
                                ByVal e As System.EventArgs) Handles pbSoundCard.Click,
                                                                     miSoundCard.Click
 
-        Dim soundCardInfo As SoundCardInfo = New SoundCardInfo
-        soundCardInfo.ShowDialog(Me)
+        Using soundCardInfo As SoundCardInfo = New SoundCardInfo
+            soundCardInfo.ShowDialog(Me)
+        End Using
 
     End Sub
 
@@ -191,8 +200,9 @@ Public Class Main
                               ByVal e As System.EventArgs) Handles pbGraphics.Click,
                                                                    miGraphics.Click
 
-        Dim videocardInfo As VideoCardInfo = New VideoCardInfo
-        videocardInfo.ShowDialog(Me)
+        Using videocardInfo As VideoCardInfo = New VideoCardInfo
+            videocardInfo.ShowDialog(Me)
+        End Using
 
     End Sub
 
@@ -201,8 +211,9 @@ Public Class Main
                              ByVal e As System.EventArgs) Handles pbNetwork.Click,
                                                                   miNetwork.Click
 
-        Dim networkInfo As NetworkInfo = New NetworkInfo
-        networkInfo.ShowDialog(Me)
+        Using networkInfo As NetworkInfo = New NetworkInfo
+            networkInfo.ShowDialog(Me)
+        End Using
 
     End Sub
 
@@ -213,8 +224,9 @@ Public Class Main
 
         ' This handler also serves the Operating System menu item, even though its name mentions
         ' only the picture box.
-        Dim operatingSystemInfo As OperatingSystemInfo = New OperatingSystemInfo
-        operatingSystemInfo.ShowDialog(Me)
+        Using operatingSystemInfo As OperatingSystemInfo = New OperatingSystemInfo
+            operatingSystemInfo.ShowDialog(Me)
+        End Using
 
     End Sub
 
@@ -225,8 +237,9 @@ Public Class Main
         ' When AutoCompileInfo is on, an in-app dialog is shown instead of the site. When it is
         ' off, the profile page opens in the default browser, outside this process.
         If (My.Settings.AutoCompileInfo = True) Then
-            Dim sevenForums As New SevenForums
-            sevenForums.ShowDialog(Me)
+            Using sevenForums As New SevenForums
+                sevenForums.ShowDialog(Me)
+            End Using
         Else
             Process.Start("http://www.sevenforums.com/profile.php?do=extra")
         End If

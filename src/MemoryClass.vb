@@ -241,16 +241,22 @@ Public Class MemoryClass
         Try
             managementObjectSearcher = New ManagementObjectSearcher(MemoryClass._ManagementQuery)
 
-            For Each managementObject As ManagementObject In managementObjectSearcher.Get()
-                memory = New MemoryClass
-                Dim row As Object = memory
-                Utility.FillProperties(row, managementObject)
-                memory = CType(row, MemoryClass)
-                memories.Add(memory)
-            Next
+            Using managementObjects As ManagementObjectCollection = managementObjectSearcher.Get()
+                For Each managementObject As ManagementObject In managementObjects
+                    Using managementObject
+                        memory = New MemoryClass
+                        Dim row As Object = memory
+                        Utility.FillProperties(row, managementObject)
+                        memory = CType(row, MemoryClass)
+                        memories.Add(memory)
+                    End Using
+                Next
+            End Using
 
         Catch ex As Exception
 
+        Finally
+            If managementObjectSearcher IsNot Nothing Then managementObjectSearcher.Dispose()
         End Try
 
         Return memories

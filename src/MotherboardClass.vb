@@ -85,16 +85,22 @@ Public Class MotherboardClass
         Try
             managementObjectSearcher = New ManagementObjectSearcher(MotherboardClass._ManagementQuery)
 
-            For Each managementObject As ManagementObject In managementObjectSearcher.Get()
-                motherboard = New MotherboardClass
-                Dim row As Object = motherboard
-                Utility.FillProperties(row, managementObject)
-                motherboard = CType(row, MotherboardClass)
-                motherboards.Add(motherboard)
-            Next
+            Using managementObjects As ManagementObjectCollection = managementObjectSearcher.Get()
+                For Each managementObject As ManagementObject In managementObjects
+                    Using managementObject
+                        motherboard = New MotherboardClass
+                        Dim row As Object = motherboard
+                        Utility.FillProperties(row, managementObject)
+                        motherboard = CType(row, MotherboardClass)
+                        motherboards.Add(motherboard)
+                    End Using
+                Next
+            End Using
 
         Catch ex As Exception
 
+        Finally
+            If managementObjectSearcher IsNot Nothing Then managementObjectSearcher.Dispose()
         End Try
 
         Return motherboards

@@ -170,16 +170,22 @@ Public Class NetworkClass
         Try
             managementObjectSearcher = New ManagementObjectSearcher(NetworkClass._ManagementQuery)
 
-            For Each managementObject As ManagementObject In managementObjectSearcher.Get()
-                network = New NetworkClass
-                Dim row As Object = network
-                Utility.FillProperties(row, managementObject)
-                network = CType(row, NetworkClass)
-                networks.Add(network)
-            Next
+            Using managementObjects As ManagementObjectCollection = managementObjectSearcher.Get()
+                For Each managementObject As ManagementObject In managementObjects
+                    Using managementObject
+                        network = New NetworkClass
+                        Dim row As Object = network
+                        Utility.FillProperties(row, managementObject)
+                        network = CType(row, NetworkClass)
+                        networks.Add(network)
+                    End Using
+                Next
+            End Using
 
         Catch ex As Exception
 
+        Finally
+            If managementObjectSearcher IsNot Nothing Then managementObjectSearcher.Dispose()
         End Try
 
         Return networks

@@ -133,16 +133,22 @@ Public Class NetworkConfigurationClass
         Try
             managementObjectSearcher = New ManagementObjectSearcher(NetworkConfigurationClass._ManagementQuery)
 
-            For Each managementObject As ManagementObject In managementObjectSearcher.Get()
-                networkConfiguration = New NetworkConfigurationClass
-                Dim row As Object = networkConfiguration
-                Utility.FillProperties(row, managementObject)
-                networkConfiguration = CType(row, NetworkConfigurationClass)
-                networkConfigurations.Add(networkConfiguration)
-            Next
+            Using managementObjects As ManagementObjectCollection = managementObjectSearcher.Get()
+                For Each managementObject As ManagementObject In managementObjects
+                    Using managementObject
+                        networkConfiguration = New NetworkConfigurationClass
+                        Dim row As Object = networkConfiguration
+                        Utility.FillProperties(row, managementObject)
+                        networkConfiguration = CType(row, NetworkConfigurationClass)
+                        networkConfigurations.Add(networkConfiguration)
+                    End Using
+                Next
+            End Using
 
         Catch ex As Exception
 
+        Finally
+            If managementObjectSearcher IsNot Nothing Then managementObjectSearcher.Dispose()
         End Try
 
         Return networkConfigurations

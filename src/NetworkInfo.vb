@@ -40,9 +40,10 @@ Public Class NetworkInfo
     End Sub
 
     Private Sub btnIPInfo_Click(sender As Object, e As EventArgs) Handles btnIPInfo.Click
-        Dim frmResult As New NetworkConfigurationInfo
-        ' Modal, owned by this form; returns only after the dialog closes.
-        frmResult.ShowDialog(Me)
+        Using frmResult As New NetworkConfigurationInfo
+            ' Modal, owned by this form; returns only after the dialog closes.
+            frmResult.ShowDialog(Me)
+        End Using
     End Sub
 End Class
 End Namespace

@@ -121,16 +121,22 @@ Public Class OperatingSystemClass
         Try
             managementObjectSearcher = New ManagementObjectSearcher(OperatingSystemClass._ManagementQuery)
 
-            For Each managementObject As ManagementObject In managementObjectSearcher.Get()
-                operatingSystem = New OperatingSystemClass
-                Dim row As Object = operatingSystem
-                Utility.FillProperties(row, managementObject)
-                operatingSystem = CType(row, OperatingSystemClass)
-                operatingSystems.Add(operatingSystem)
-            Next
+            Using managementObjects As ManagementObjectCollection = managementObjectSearcher.Get()
+                For Each managementObject As ManagementObject In managementObjects
+                    Using managementObject
+                        operatingSystem = New OperatingSystemClass
+                        Dim row As Object = operatingSystem
+                        Utility.FillProperties(row, managementObject)
+                        operatingSystem = CType(row, OperatingSystemClass)
+                        operatingSystems.Add(operatingSystem)
+                    End Using
+                Next
+            End Using
 
         Catch ex As Exception
 
+        Finally
+            If managementObjectSearcher IsNot Nothing Then managementObjectSearcher.Dispose()
         End Try
 
         Return operatingSystems

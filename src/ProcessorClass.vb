@@ -145,16 +145,22 @@ Public Class ProcessorClass
         Try
             managementObjectSearcher = New ManagementObjectSearcher(ProcessorClass._ManagementQuery)
 
-            For Each managementObject As ManagementObject In managementObjectSearcher.Get()
-                processor = New ProcessorClass
-                Dim row As Object = processor
-                Utility.FillProperties(row, managementObject)
-                processor = CType(row, ProcessorClass)
-                processors.Add(processor)
-            Next
+            Using managementObjects As ManagementObjectCollection = managementObjectSearcher.Get()
+                For Each managementObject As ManagementObject In managementObjects
+                    Using managementObject
+                        processor = New ProcessorClass
+                        Dim row As Object = processor
+                        Utility.FillProperties(row, managementObject)
+                        processor = CType(row, ProcessorClass)
+                        processors.Add(processor)
+                    End Using
+                Next
+            End Using
 
         Catch ex As Exception
 
+        Finally
+            If managementObjectSearcher IsNot Nothing Then managementObjectSearcher.Dispose()
         End Try
 
         Return processors

@@ -61,16 +61,22 @@ Public Class SoundCardClass
         Try
             managementObjectSearcher = New ManagementObjectSearcher(SoundCardClass._ManagementQuery)
 
-            For Each managementObject As ManagementObject In managementObjectSearcher.Get()
-                soundCard = New SoundCardClass
-                Dim row As Object = soundCard
-                Utility.FillProperties(row, managementObject)
-                soundCard = CType(row, SoundCardClass)
-                soundCards.Add(soundCard)
-            Next
+            Using managementObjects As ManagementObjectCollection = managementObjectSearcher.Get()
+                For Each managementObject As ManagementObject In managementObjects
+                    Using managementObject
+                        soundCard = New SoundCardClass
+                        Dim row As Object = soundCard
+                        Utility.FillProperties(row, managementObject)
+                        soundCard = CType(row, SoundCardClass)
+                        soundCards.Add(soundCard)
+                    End Using
+                Next
+            End Using
 
         Catch ex As Exception
 
+        Finally
+            If managementObjectSearcher IsNot Nothing Then managementObjectSearcher.Dispose()
         End Try
 
         Return soundCards

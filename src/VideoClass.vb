@@ -193,16 +193,22 @@ Public Class VideoClass
         Try
             managementObjectSearcher = New ManagementObjectSearcher(VideoClass._ManagementQuery)
 
-            For Each managementObject As ManagementObject In managementObjectSearcher.Get()
-                video = New VideoClass
-                Dim row As Object = video
-                Utility.FillProperties(row, managementObject)
-                video = CType(row, VideoClass)
-                videos.Add(video)
-            Next
+            Using managementObjects As ManagementObjectCollection = managementObjectSearcher.Get()
+                For Each managementObject As ManagementObject In managementObjects
+                    Using managementObject
+                        video = New VideoClass
+                        Dim row As Object = video
+                        Utility.FillProperties(row, managementObject)
+                        video = CType(row, VideoClass)
+                        videos.Add(video)
+                    End Using
+                Next
+            End Using
 
         Catch ex As Exception
 
+        Finally
+            If managementObjectSearcher IsNot Nothing Then managementObjectSearcher.Dispose()
         End Try
 
         Return videos

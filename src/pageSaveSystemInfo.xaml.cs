@@ -25,7 +25,7 @@ namespace SystemInfo
 
         private void btnSaveSystemInfo_Click(object sender, RoutedEventArgs e)
         {
-            string filepath = "\\system_info.txt";
+            string filepath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "system_info.txt");
             try
             {
                 File.WriteAllText(filepath, txtSystemInfo.Text);

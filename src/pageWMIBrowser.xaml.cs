@@ -78,7 +78,9 @@ namespace SystemInfo
 
                 // Query errors such as an unknown class surface while enumerating here and are
                 // reported by the catch below, not thrown to the caller.
-                foreach (ManagementObject mngntObj in mngntObjSearcher.Get())
+                using (ManagementObjectCollection mngntObjs = mngntObjSearcher.Get())
+                foreach (ManagementObject mngntObj in mngntObjs)
+                using (mngntObj)
                 {
                     // iterating trough property collection
                     // "Properties" property of ManagementObject represents
@@ -90,8 +92,9 @@ namespace SystemInfo
                             //Insert item into ListView control with appropriate values
                             SystemData data = new SystemData();
                             // Every row of one instance gets that instance's Name, which becomes
-                            // its group header.
-                            data.GroupName = mngntObj["Name"].ToString();
+                            // its group header; an instance without a Name is headed by its path.
+                            data.GroupName = Convert.ToString(mngntObj.Properties.Cast<PropertyData>()
+                                .FirstOrDefault(p => p.Name == "Name")?.Value ?? mngntObj.Path.RelativePath);
 
                             // A value whose text is empty is treated the same as a null value.
                             if (propData.Value != null && propData.Value.ToString() != "")
@@ -132,6 +135,10 @@ namespace SystemInfo
             catch (Exception ex)
             {
                 Write(ex.ToString());
+            }
+            finally
+            {
+                mngntObjSearcher.Dispose();
             }
         }
 

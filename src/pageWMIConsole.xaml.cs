@@ -37,9 +37,8 @@ namespace SystemInfo
 
         private void btnSaveConsole_Click(object sender, RoutedEventArgs e)
         {
-            // A path starting with a backslash is rooted at the current drive, not the application
-            // folder.
-            string filepath = "\\system_info_console.txt";
+            // Saved in the user's Documents folder, which an ordinary user may write to.
+            string filepath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "system_info_console.txt");
             try
             {
                 File.WriteAllText(filepath, txtConsole.Text);
@@ -60,9 +59,10 @@ namespace SystemInfo
         {
             try
             {
-                // Items are appended without clearing, so loading twice lists every command twice.
+                // The list is replaced, so loading again after an edit shows the file as it is now.
                 // A missing file shows its exception text in the console.
                 string[] lst = System.IO.File.ReadAllLines(_commandsFilePath);
+                lbCommands.Items.Clear();
                 foreach (var item in lst)
                     lbCommands.Items.Add(item);
             }
@@ -204,12 +204,13 @@ namespace SystemInfo
             ManagementObjectCollection instances = items.GetInstances(); 
             // Get all properties in the Management Classs 
             PropertyDataCollection properties = items.Properties; 
-            Dictionary<string, object> headers = new Dictionary<string, object>(); 
+            // A list, not a dictionary: every instance repeats the same property names.
+            List<KeyValuePair<string, object>> headers = new List<KeyValuePair<string, object>>(); 
             foreach (ManagementBaseObject inst in instances) 
             { 
                 foreach (PropertyData property in properties) 
                 { 
-                    headers.Add(property.Name, inst.Properties[property.Name].Value); 
+                    headers.Add(new KeyValuePair<string, object>(property.Name, inst.Properties[property.Name].Value)); 
                 } 
             } 
  

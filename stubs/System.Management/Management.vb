@@ -10,6 +10,7 @@
 ''' Runs a WQL query against the data file that WMI_DATA_FILE names.
 ''' </summary>
 Public Class ManagementObjectSearcher
+    Implements IDisposable
 
     Private ReadOnly _QueryString As String
 
@@ -53,6 +54,12 @@ Public Class ManagementObjectSearcher
         Return instances
     End Function
 
+    ''' <summary>
+    ''' Holds nothing to release: the data file is read and closed within Get.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
+
 End Class
 
 ''' <summary>
@@ -60,12 +67,21 @@ End Class
 ''' </summary>
 Public Class ManagementObjectCollection
     Inherits List(Of ManagementObject)
+    Implements IDisposable
+
+    ''' <summary>
+    ''' Holds nothing to release: the data file is read and closed within Get.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
+
 End Class
 
 ''' <summary>
 ''' One instance of a WMI class.
 ''' </summary>
 Public Class ManagementObject
+    Implements IDisposable
 
     Private ReadOnly _Properties As New PropertyDataCollection
 
@@ -74,6 +90,12 @@ Public Class ManagementObject
             Return Me._Properties
         End Get
     End Property
+
+    ''' <summary>
+    ''' Holds nothing to release: the data file is read and closed within Get.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
 
 End Class
 
