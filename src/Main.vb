@@ -73,14 +73,14 @@ Public Class Main
                                  Handles MyBase.KeyPress
 
         ' The form has KeyPreview set, so it sees every key before the focused control does.
-        ' Marking all keys handled here, before the Esc check, stops any key from reaching the
-        ' read-only summary boxes.
-        e.Handled = True
+        ' Only Esc is marked handled; other keys still reach the read-only summary boxes, so
+        ' their text can be copied.
 
         ' Asc(27) is the Escape character; no other key has an action.
         Select Case Asc(e.KeyChar)
 
             Case 27 'Close form - Esc
+                e.Handled = True
                 Me.Close()
 
         End Select
