@@ -70,7 +70,7 @@ Public Class ManagementObjectCollection
     Implements IDisposable
 
     ''' <summary>
-    ''' Holds nothing to release: the data file is read and closed within Get.
+    ''' Holds nothing to release.
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
     End Sub
@@ -92,7 +92,7 @@ Public Class ManagementObject
     End Property
 
     ''' <summary>
-    ''' Holds nothing to release: the data file is read and closed within Get.
+    ''' Holds nothing to release.
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
     End Sub
