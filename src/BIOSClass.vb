@@ -106,11 +106,7 @@ Public Class BIOSClass
                     Using managementObject
                         ' A new instance for each result, so records never share state.
                         biosItem = New BIOSClass
-                        Dim row As Object = biosItem
-                        Utility.FillProperties(row, managementObject)
-                        ' Row must still hold a BIOSClass here. Any other type raises
-                        ' InvalidCastException, which ends the loop through the catch below.
-                        biosItem = CType(row, BIOSClass)
+                        Utility.FillProperties(biosItem, managementObject)
                         biosItems.Add(biosItem)
                     End Using
                 Next

@@ -112,11 +112,7 @@ Public Class HardDiskClass
                 For Each managementObject As ManagementObject In managementObjects
                     Using managementObject
                         hardDisk = New HardDiskClass
-                        Dim row As Object = hardDisk
-                        Utility.FillProperties(row, managementObject)
-                        ' If row no longer holds a HardDiskClass, this cast throws and the catch below
-                        ' ends the enumeration.
-                        hardDisk = CType(row, HardDiskClass)
+                        Utility.FillProperties(hardDisk, managementObject)
                         hardDisks.Add(hardDisk)
                     End Using
                 Next

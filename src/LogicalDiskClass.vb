@@ -192,11 +192,7 @@ Public Class LogicalDiskClass
                     Using managementObject
                         ' Each result gets its own instance, so no record shares fields with another.
                         logicalDisk = New LogicalDiskClass
-                        Dim row As Object = logicalDisk
-                        Utility.FillProperties(row, managementObject)
-                        ' The cast needs row to still be a LogicalDiskClass. Any other type throws, and
-                        ' the empty catch below ends the enumeration.
-                        logicalDisk = CType(row, LogicalDiskClass)
+                        Utility.FillProperties(logicalDisk, managementObject)
                         logicalDisks.Add(logicalDisk)
                     End Using
                 Next

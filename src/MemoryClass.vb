@@ -245,9 +245,7 @@ Public Class MemoryClass
                 For Each managementObject As ManagementObject In managementObjects
                     Using managementObject
                         memory = New MemoryClass
-                        Dim row As Object = memory
-                        Utility.FillProperties(row, managementObject)
-                        memory = CType(row, MemoryClass)
+                        Utility.FillProperties(memory, managementObject)
                         memories.Add(memory)
                     End Using
                 Next

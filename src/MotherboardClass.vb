@@ -89,9 +89,7 @@ Public Class MotherboardClass
                 For Each managementObject As ManagementObject In managementObjects
                     Using managementObject
                         motherboard = New MotherboardClass
-                        Dim row As Object = motherboard
-                        Utility.FillProperties(row, managementObject)
-                        motherboard = CType(row, MotherboardClass)
+                        Utility.FillProperties(motherboard, managementObject)
                         motherboards.Add(motherboard)
                     End Using
                 Next

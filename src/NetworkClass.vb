@@ -174,9 +174,7 @@ Public Class NetworkClass
                 For Each managementObject As ManagementObject In managementObjects
                     Using managementObject
                         network = New NetworkClass
-                        Dim row As Object = network
-                        Utility.FillProperties(row, managementObject)
-                        network = CType(row, NetworkClass)
+                        Utility.FillProperties(network, managementObject)
                         networks.Add(network)
                     End Using
                 Next

@@ -137,9 +137,7 @@ Public Class NetworkConfigurationClass
                 For Each managementObject As ManagementObject In managementObjects
                     Using managementObject
                         networkConfiguration = New NetworkConfigurationClass
-                        Dim row As Object = networkConfiguration
-                        Utility.FillProperties(row, managementObject)
-                        networkConfiguration = CType(row, NetworkConfigurationClass)
+                        Utility.FillProperties(networkConfiguration, managementObject)
                         networkConfigurations.Add(networkConfiguration)
                     End Using
                 Next

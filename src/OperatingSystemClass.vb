@@ -125,9 +125,7 @@ Public Class OperatingSystemClass
                 For Each managementObject As ManagementObject In managementObjects
                     Using managementObject
                         operatingSystem = New OperatingSystemClass
-                        Dim row As Object = operatingSystem
-                        Utility.FillProperties(row, managementObject)
-                        operatingSystem = CType(row, OperatingSystemClass)
+                        Utility.FillProperties(operatingSystem, managementObject)
                         operatingSystems.Add(operatingSystem)
                     End Using
                 Next

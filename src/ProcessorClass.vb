@@ -149,9 +149,7 @@ Public Class ProcessorClass
                 For Each managementObject As ManagementObject In managementObjects
                     Using managementObject
                         processor = New ProcessorClass
-                        Dim row As Object = processor
-                        Utility.FillProperties(row, managementObject)
-                        processor = CType(row, ProcessorClass)
+                        Utility.FillProperties(processor, managementObject)
                         processors.Add(processor)
                     End Using
                 Next

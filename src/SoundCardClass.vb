@@ -65,9 +65,7 @@ Public Class SoundCardClass
                 For Each managementObject As ManagementObject In managementObjects
                     Using managementObject
                         soundCard = New SoundCardClass
-                        Dim row As Object = soundCard
-                        Utility.FillProperties(row, managementObject)
-                        soundCard = CType(row, SoundCardClass)
+                        Utility.FillProperties(soundCard, managementObject)
                         soundCards.Add(soundCard)
                     End Using
                 Next

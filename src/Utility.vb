@@ -12,7 +12,7 @@ Public Module Utility
     ''' Sets each property of row that the WMI object carries, converted to the property's type. A
     ''' property that the object lacks, or holds as Nothing, keeps its default.
     ''' </summary>
-    Public Sub FillProperties(ByRef row As Object, ByVal managementObject As ManagementObject)
+    Public Sub FillProperties(ByVal row As Object, ByVal managementObject As ManagementObject)
         For Each data As PropertyData In managementObject.Properties
             Dim rowProperty As Reflection.PropertyInfo = row.GetType().GetProperty(data.Name)
             If rowProperty IsNot Nothing AndAlso data.Value IsNot Nothing Then

@@ -197,9 +197,7 @@ Public Class VideoClass
                 For Each managementObject As ManagementObject In managementObjects
                     Using managementObject
                         video = New VideoClass
-                        Dim row As Object = video
-                        Utility.FillProperties(row, managementObject)
-                        video = CType(row, VideoClass)
+                        Utility.FillProperties(video, managementObject)
                         videos.Add(video)
                     End Using
                 Next

@@ -15,9 +15,8 @@ Public Class UtilityTests
         managementObject.Properties.Add(New PropertyData("IPAddress", New String() {"192.0.2.10", "fe80::1"}))
         managementObject.Properties.Add(New PropertyData("Description", Nothing))
         managementObject.Properties.Add(New PropertyData("SettingID", "not a member"))
-        Dim row As Object = New NetworkConfigurationClass
-        Utility.FillProperties(row, managementObject)
-        Dim configuration As NetworkConfigurationClass = CType(row, NetworkConfigurationClass)
+        Dim configuration As New NetworkConfigurationClass
+        Utility.FillProperties(configuration, managementObject)
         Assert.Equal(7UI, configuration.Index)
         Assert.True(configuration.IPEnabled)
         Assert.True(configuration.DHCPEnabled)
@@ -28,10 +27,10 @@ Public Class UtilityTests
         managementObject = New ManagementObject
         managementObject.Properties.Add(New PropertyData("AddressWidth", CUShort(64)))
         managementObject.Properties.Add(New PropertyData("MaxClockSpeed", CUInt(3000)))
-        row = New ProcessorClass
-        Utility.FillProperties(row, managementObject)
-        Assert.Equal(64US, CType(row, ProcessorClass).AddressWidth)
-        Assert.Equal(3000UI, CType(row, ProcessorClass).MaxClockSpeed)
+        Dim processor As New ProcessorClass
+        Utility.FillProperties(processor, managementObject)
+        Assert.Equal(64US, processor.AddressWidth)
+        Assert.Equal(3000UI, processor.MaxClockSpeed)
     End Sub
 
     <Fact>
