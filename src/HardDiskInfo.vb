@@ -17,7 +17,7 @@ Public Class HardDiskInfo
             txtMediaType.Text = .MediaType
             txtPartitions.Text = .Partitions
             txtSerialNumber.Text = .SerialNumber
-            txtSize.Text = Utility.GetSize(.Size, False).ToString()
+            txtSize.Text = Utility.GetSize(.Size, False)
         End With
 
         MyBase.ShowData()

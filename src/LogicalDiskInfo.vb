@@ -21,7 +21,7 @@ Public Class LogicalDiskInfo
             txtDriveType.Text = .DriveTypeString
             txtMediaType.Text = .MediaTypeString
             txtFileSystem.Text = .FileSystem
-            txtSize.Text = Utility.GetSize(.Size, False).ToString()
+            txtSize.Text = Utility.GetSize(.Size, False)
             txtVolumeSerialNumber.Text = .VolumeSerialNumber
             txtVolumeName.Text = .VolumeName
         End With

@@ -14,13 +14,13 @@ Public Class MemoryInfo
     End Sub
 
     Protected Overrides Sub ShowData()
-        txtTotalMemory.Text = Utility.GetSize(TotalCapacity, False).ToString
+        txtTotalMemory.Text = Utility.GetSize(TotalCapacity, False)
         ' _InstanceIndex must lie between 0 and _InstanceNumber - 1; with no modules listed, this
         ' Item call throws.
         Dim Memory As MemoryClass = DataSource.Item(_InstanceIndex)
 
         txtBankLabel.Text = Memory.BankLabel
-        txtCapacity.Text = Utility.GetSize(Memory.Capacity, False).ToString
+        txtCapacity.Text = Utility.GetSize(Memory.Capacity, False)
         txtManufacturer.Text = Memory.Manufacturer
         txtFormFactor.Text = Memory.FormFactorString
         txtMemoryType.Text = Memory.MemoryTypeString
