@@ -58,8 +58,7 @@ Public Class InfoFormModel
     ''' Close on ESC
     ''' </summary>
     Private Sub InfoFormModel_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        ' 27 is the ESC character code.
-        If Asc(e.KeyChar) = 27 Then
+        If Asc(e.KeyChar) = Keys.Escape Then
             ' Only ESC is marked handled; with KeyPreview on, other keys still reach the child
             ' controls, so their text can be copied.
             e.Handled = True

@@ -76,10 +76,10 @@ Public Class Main
         ' Only Esc is marked handled; other keys still reach the read-only summary boxes, so
         ' their text can be copied.
 
-        ' Asc(27) is the Escape character; no other key has an action.
+        ' No key other than Esc has an action.
         Select Case Asc(e.KeyChar)
 
-            Case 27 'Close form - Esc
+            Case Keys.Escape 'Close form - Esc
                 e.Handled = True
                 Me.Close()
 
