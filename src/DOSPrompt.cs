@@ -58,19 +58,19 @@ namespace SystemInfo
              {
                  // Standard error is read on another thread while standard output is read here, so
                  // a child that fills the error pipe before it closes its output cannot block both.
-                 var error = proc.StandardError.ReadToEndAsync();
-                 string s = proc.StandardOutput.ReadToEnd();
-                 string s2 = error.Result;
+                 var errorRead = proc.StandardError.ReadToEndAsync();
+                 string output = proc.StandardOutput.ReadToEnd();
+                 string errorOutput = errorRead.Result;
                  proc.WaitForExit();
                  // Standard output wins; error text is returned only when standard output is empty,
                  // and "..." when both are empty.
-                 if (s.Length != 0)
+                 if (output.Length != 0)
                  {
-                     return s;
+                     return output;
                  }
-                 else if (s2.Length != 0)
+                 else if (errorOutput.Length != 0)
                  {
-                     return s2;
+                     return errorOutput;
                  }
                  else
                  {
@@ -100,17 +100,17 @@ namespace SystemInfo
 
              using (var proc = Process.Start(info))
              {
-                 var error = proc.StandardError.ReadToEndAsync();
-                 string s = proc.StandardOutput.ReadToEnd();
-                 string s2 = error.Result;
+                 var errorRead = proc.StandardError.ReadToEndAsync();
+                 string output = proc.StandardOutput.ReadToEnd();
+                 string errorOutput = errorRead.Result;
                  proc.WaitForExit();
-                 if (s.Length != 0)
+                 if (output.Length != 0)
                  {
-                     return s;
+                     return output;
                  }
-                 else if (s2.Length != 0)
+                 else if (errorOutput.Length != 0)
                  {
-                     return s2;
+                     return errorOutput;
                  }
                  else
                  {

@@ -100,7 +100,7 @@ namespace SystemInfo
                             if (propData.Value != null && propData.Value.ToString() != "")
                             {
 
-                                data.Key = (propData.Name);
+                                data.Key = propData.Name;
                                 data.Value = GetPropertyValue(propData);
                             }
                             else
