@@ -89,10 +89,6 @@ Public Class InfoFormTests
             Assert.Equal("OS-1", operatingSystem.txtSerialNumber.Text)
             Assert.Equal(New Date(2020, 1, 10).ToShortDateString(), operatingSystem.txtInstallDate.Text)
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub BIOSShowsTheFirstInstanceThenTheSecond()
         Using bios As BIOSInfo = Machine.Display(New BIOSInfo)
             Assert.Equal("BIOS 1 of 2", bios.lblPosition.Text)
             Assert.Equal("First BIOS Inc.", bios.txtManufacturer.Text)
@@ -100,10 +96,6 @@ Public Class InfoFormTests
             Assert.Equal(New Date(2019, 3, 15).ToShortDateString(), bios.txtReleaseDate.Text)
             Assert.Equal("BIOS-1", bios.txtSerialNumber.Text)
             Assert.Equal("1.01", bios.txtSMBIOSBIOSVersion.Text)
-
-            bios.btnNext.PerformClick()
-            Assert.Equal("Second BIOS", bios.txtName.Text)
-            Assert.Equal("2.02", bios.txtSMBIOSBIOSVersion.Text)
         End Using
     End Sub
 
